@@ -4,7 +4,8 @@
 ' <OpResult xsi:type="xsd:string">: the operation's name, then each parameter's value in the
 ' order received, separated by spaces, an array's items joined by commas. GetCarriers answers
 ' the carrier names given on the command line. An Input or xml parameter that is not
-' well-formed XML gets a soap:Client fault with the parser's message.
+' well-formed XML gets a soap:Client fault with the parser's message and an empty detail,
+' which tells the client that the fault is in the Body, not a header.
 ' Usage: SoapStandIn <port> [carrier ...]
 Public Module SoapStandIn
     Const SoapNs As String = "http://schemas.xmlsoap.org/soap/envelope/"
@@ -54,6 +55,7 @@ Public Module SoapStandIn
                                     writer.WriteStartElement("soap", "Fault", SoapNs)
                                     writer.WriteElementString("faultcode", "soap:Client")
                                     writer.WriteElementString("faultstring", ex.Message)
+                                    writer.WriteElementString("detail", "")
                                     writer.WriteEndElement()
                                 End Sub)
             Return
