@@ -12,14 +12,16 @@ Public Module SoapStandIn
     Const XsiNs As String = "http://www.w3.org/2001/XMLSchema-instance"
 
     Public Sub Main(ByVal args As String())
+        Dim address As String = "http://127.0.0.1:" & args(0) & "/"
+        Dim carriers As String() = args.Skip(1).ToArray()
         Dim listener As New HttpListener()
-        listener.Prefixes.Add("http://127.0.0.1:" & args(0) & "/")
+        listener.Prefixes.Add(address)
         listener.Start()
-        Console.WriteLine("SoapStandIn listening on http://127.0.0.1:" & args(0) & "/")
+        Console.WriteLine("SoapStandIn listening on " & address)
         Do
             Dim context As HttpListenerContext = listener.GetContext()
             Try
-                Answer(context, args.Skip(1).ToArray())
+                Answer(context, carriers)
             Catch ex As HttpListenerException
                 ' The client went away before the answer was written.
             End Try
