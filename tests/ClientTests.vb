@@ -107,6 +107,7 @@ Public Class ClientTests
         Dim content As New ContentProducerAPIWebService With {.Url = Url}
         Dim fault = Assert.Throws(Of SoapException)(Function() content.RecieveEpisodeXML("<episode>"))
         Assert.Equal("Client", fault.Code.Name)
+        Assert.Throws(Of SoapException)(Function() content.RecieveContactRoleXML("<episode>"))
     End Sub
 
     <Fact>

@@ -714,6 +714,7 @@ Public Class ContentProducerAPIWebService
         Try 
             results = Me.Invoke("RecieveContactRoleXML", New Object() {Input})
         Catch e As System.Exception
+            Throw
         End Try
         Return CType(results(0),String)
     End Function
