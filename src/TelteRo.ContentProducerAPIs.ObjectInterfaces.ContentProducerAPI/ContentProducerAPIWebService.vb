@@ -32,7 +32,7 @@ Public Class ContentProducerAPIWebService
             ' Timeout and credentials are not set here, so the protocol defaults apply: a
             ' 100-second timeout per synchronous call and no credentials attached to the
             ' request.
-            Me.Url = CType(System.Configuration.ConfigurationSettings.AppSettings("TelteRo.ContentProducerAPIs.ObjectInterfaces.ContentProducerAPI.ContentProducerAPIWebService"),String)
+            Me.Url = System.Configuration.ConfigurationSettings.AppSettings("TelteRo.ContentProducerAPIs.ObjectInterfaces.ContentProducerAPI.ContentProducerAPIWebService")
         Else
             ' This address is used only when no appSettings entry exists. A deployment that
             ' lacks the setting sends every call to whatever service answers on the local
@@ -61,7 +61,7 @@ Public Class ContentProducerAPIWebService
         ' reply is declared as Object and maps to xsd:anyType, so what comes back depends on
         ' how the service types its element. Callers should test the runtime type before using
         ' it.
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginDuplicateEpisode(ByVal sourceEpisodeId As Integer, ByVal destinationEpisodeId As Integer, ByVal deleteOperation As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -76,9 +76,9 @@ Public Class ContentProducerAPIWebService
         ' EndInvoke blocks until the call completes if it has not already, and rethrows a
         ' service fault as SoapException. Pass only the IAsyncResult from
         ' BeginDuplicateEpisode. A result started by another Begin method of this class holds
-        ' that operation's reply, and the cast below can then fail or return the wrong data.
+        ' that operation's reply, which is then returned as if it were this one's.
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -89,7 +89,7 @@ Public Class ContentProducerAPIWebService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1/DuplicateContentItem", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function DuplicateContentItem(ByVal contentItemId As Integer, ByVal destinationEpisodeId As Integer) As Object
         Dim results() As Object = Me.Invoke("DuplicateContentItem", New Object() {contentItemId, destinationEpisodeId})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -102,12 +102,12 @@ Public Class ContentProducerAPIWebService
     End Function
     
     ''' <summary>
-    ''' The cast expects the single return value of DuplicateContentItem. Passing an
-    ''' IAsyncResult from another Begin method breaks that assumption.
+    ''' The reply is expected to be the single return value of DuplicateContentItem.
+    ''' Passing an IAsyncResult from another Begin method breaks that assumption.
     ''' </summary>
     Public Function EndDuplicateContentItem(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -117,7 +117,7 @@ Public Class ContentProducerAPIWebService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1/DuplicateContentItemGroup", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function DuplicateContentItemGroup(ByVal contentItemGroupId As Integer, ByVal destinationEpisodeId As Integer) As Object
         Dim results() As Object = Me.Invoke("DuplicateContentItemGroup", New Object() {contentItemGroupId, destinationEpisodeId})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginDuplicateContentItemGroup(ByVal contentItemGroupId As Integer, ByVal destinationEpisodeId As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -126,7 +126,7 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndDuplicateContentItemGroup(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -138,7 +138,7 @@ Public Class ContentProducerAPIWebService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1/DuplicateContentItems", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function DuplicateContentItems(ByVal contentItems() As Object, ByVal contentItemGroups() As Object, ByVal destinationEpisodeId As Integer) As Object
         Dim results() As Object = Me.Invoke("DuplicateContentItems", New Object() {contentItems, contentItemGroups, destinationEpisodeId})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -152,7 +152,7 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndDuplicateContentItems(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -164,7 +164,7 @@ Public Class ContentProducerAPIWebService
         ' The synchronous call blocks the calling thread until the reply arrives or Timeout
         ' elapses. A timeout surfaces as a WebException.
         Dim results() As Object = Me.Invoke("ReceiveEMCGPublishedXML", New Object() {Input})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginReceiveEMCGPublishedXML(ByVal Input As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -173,7 +173,7 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndReceiveEMCGPublishedXML(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -710,12 +710,7 @@ Public Class ContentProducerAPIWebService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1/RecieveContactRoleXM" &  _
         "L", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function RecieveContactRoleXML(ByVal Input As String) As String
-        Dim results() As Object = Nothing
-        Try 
-            results = Me.Invoke("RecieveContactRoleXML", New Object() {Input})
-        Catch e As System.Exception
-            Throw
-        End Try
+        Dim results() As Object = Me.Invoke("RecieveContactRoleXML", New Object() {Input})
         Return CType(results(0),String)
     End Function
     
@@ -774,7 +769,7 @@ Public Class ContentProducerAPIWebService
         "XML", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ReceiveMediumFolderXML(ByVal Input As String) As Object
         Dim results() As Object = Me.Invoke("ReceiveMediumFolderXML", New Object() {Input})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginReceiveMediumFolderXML(ByVal Input As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -783,7 +778,7 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndReceiveMediumFolderXML(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -794,7 +789,7 @@ Public Class ContentProducerAPIWebService
         "XML2", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ReceiveMediumFolderXML2(ByVal Input As String) As Object
         Dim results() As Object = Me.Invoke("ReceiveMediumFolderXML2", New Object() {Input})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginReceiveMediumFolderXML2(ByVal Input As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -803,7 +798,7 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndReceiveMediumFolderXML2(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
@@ -813,7 +808,7 @@ Public Class ContentProducerAPIWebService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1/ReceiveSequenceXML", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ReceiveSequenceXML(ByVal Input As String) As Object
         Dim results() As Object = Me.Invoke("ReceiveSequenceXML", New Object() {Input})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginReceiveSequenceXML(ByVal Input As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -822,13 +817,13 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndReceiveSequenceXML(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1/ReceiveSequenceXML2", RequestNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", ResponseNamespace:="http://services.example/Teltero.ContentProducerAPIs.Webservice/Service1", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ReceiveSequenceXML2(ByVal Input As String) As Object
         Dim results() As Object = Me.Invoke("ReceiveSequenceXML2", New Object() {Input})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Function BeginReceiveSequenceXML2(ByVal Input As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -837,7 +832,7 @@ Public Class ContentProducerAPIWebService
     
     Public Function EndReceiveSequenceXML2(ByVal asyncResult As System.IAsyncResult) As Object
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     ''' <summary>
