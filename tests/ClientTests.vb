@@ -26,9 +26,9 @@ Public Class ClientTests
         Return port
     End Function
 
-    Private Class RequestOf
+    Private Class RequestInspector
         Inherits ContentProducerAPIWebService
-        Public Function Made(ByVal uri As Uri) As HttpWebRequest
+        Public Function RequestFor(ByVal uri As Uri) As HttpWebRequest
             Return CType(GetWebRequest(uri), HttpWebRequest)
         End Function
     End Class
@@ -112,6 +112,6 @@ Public Class ClientTests
 
     <Fact>
     Public Sub EveryRequestGoesOutWithoutKeepAlive()
-        Assert.False(New RequestOf().Made(New Uri(Url)).KeepAlive)
+        Assert.False(New RequestInspector().RequestFor(New Uri(Url)).KeepAlive)
     End Sub
 End Class
